@@ -127,7 +127,7 @@ Partial Class MergeDialog
         Me.EventIndex.Name = "EventIndex"
         Me.EventIndex.Size = New System.Drawing.Size(67, 20)
         Me.EventIndex.TabIndex = 0
-        Me.EventIndex.Value = New Decimal(New Integer() {1, 0, 0, -2147483648})
+        Me.EventIndex.Value = New Decimal(New Integer() {0, 0, 0, 0})
         '
         'MergeDialog
         '

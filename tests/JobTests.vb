@@ -58,6 +58,8 @@ Public Class JobTests
 
     <Fact>
     Public Sub MergeEndIsTheScriptsEventCount()
+        ' It opens on the beginning, so OK at once gives 0.
+        Assert.Equal({"0"}, RunMain({"merge", "7"}, Sub(f As MergeDialog) f.OK_Button.PerformClick()))
         Dim lines = RunMain({"merge", "7"},
             Sub(f As MergeDialog)
                 f.ComboBox1.SelectedIndex = 1
