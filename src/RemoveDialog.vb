@@ -1,10 +1,10 @@
 Public Class RemoveDialog
 
     ''' <summary>
-    ''' x is True only while AllSelect clears "Select All", so All_CheckedChanged can tell that
-    ''' change from a user click.
+    ''' ClearingSelectAll is True only while AllSelect clears "Select All", so All_CheckedChanged
+    ''' can tell that change from a user click.
     ''' </summary>
-    Private x As Boolean = False
+    Private ClearingSelectAll As Boolean = False
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
@@ -28,7 +28,7 @@ Public Class RemoveDialog
             PStart.Checked = True
         Else
             ' When AllSelect caused this change, keep the other ticked kinds as chosen.
-            If x Then
+            If ClearingSelectAll Then
                 Exit Sub
             Else
                 Delay.Checked = False
@@ -48,11 +48,11 @@ Public Class RemoveDialog
     End Sub
     Private Sub AllSelect()
         If All.Checked Then
-            ' Setting All.Checked raises All.CheckedChanged at once; without x that handler would
-            ' clear every kind, not just the one unticked.
-            x = True
+            ' Setting All.Checked raises All.CheckedChanged at once; without ClearingSelectAll that
+            ' handler would clear every kind, not just the one unticked.
+            ClearingSelectAll = True
             All.Checked = False
-            x = False
+            ClearingSelectAll = False
         End If
     End Sub
 
