@@ -8,7 +8,6 @@ Public Class KeyboardEventDialog
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim i As Integer
         Dim one As String
-        Dim [single] As Char
         Dim temp As String
 
         ' SelectedIndex stays -1 until an item is actually picked (setting Text alone does not
@@ -20,8 +19,7 @@ Public Class KeyboardEventDialog
                 ' Each character becomes its own one-letter string, so "ab" adds "a" then "b"; an
                 ' empty box adds nothing.
                 For i = 0 To temp.Length - 1
-                    [single] = temp.Chars(i)
-                    one = [single]
+                    one = temp.Chars(i)
                     output.Add(one)
                 Next
             Case 1 'specific key
@@ -33,8 +31,7 @@ Public Class KeyboardEventDialog
                 output.Add(assign(ComboBox2.Text))
                 temp = TextBox2.Text
                 For i = 0 To temp.Length - 1
-                    [single] = temp.Chars(i)
-                    one = [single]
+                    one = temp.Chars(i)
                     output.Add(one)
                 Next
         End Select
