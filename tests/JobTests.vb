@@ -1,4 +1,4 @@
-' One test a job of shared/JOBS.md, through the program's start as a user would use it.
+' One test a dialog, through the program's start as a user would use it.
 Public Class JobTests
 
     <Fact>
